@@ -1,0 +1,21 @@
+Public Class Form2
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim z As String = ""
+        read2()
+
+        ' vivodVirOrUb appends to its string, so z is cleared before each column.
+        z = ""
+        vivodVirOrUb(vir, z)
+        TextBox3.Text = z
+
+        z = ""
+        vivodVirOrUb(ub, z)
+        TextBox4.Text = z
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        End
+    End Sub
+
+
+End Class
