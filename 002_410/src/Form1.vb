@@ -204,8 +204,8 @@ Public Class Form1
         Dim string1, string2 As String, P As String, filename1, filename2 As String
         P = ""
         string1 = ""
-        filename1 = "C:\Users\Dalriro\Desktop\Мои документы\Лабы по инфе (2 сем.)\4.10\Лаб 4.10\bin\Debug\" & TextBox1.Text & ".txt"
-        filename2 = "C:\Users\Dalriro\Desktop\Мои документы\Лабы по инфе (2 сем.)\4.10\Лаб 4.10\bin\Debug\" & TextBox2.Text & ".txt"
+        filename1 = TextBox1.Text & ".txt"
+        filename2 = TextBox2.Text & ".txt"
         'Считываем исходный текстовый файл
         readdes(filename1, string1, P)
         'Записываем строки, удовлетворяющие заданию, в файл  результатов
