@@ -9,9 +9,13 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' Mono's grid loses the rows that come into its empty list while it is bound, so it is bound
+        ' again once they are in.
+        Me.МагазинDataGridView.DataSource = Nothing
         ' ClearBeforeFill is True, so the second Fill replaces the rows instead of doubling them.
         Me.МагазинTableAdapter.Fill(Me.МагазинDataSet.Магазин)
         Me.МагазинTableAdapter.Fill(Me.МагазинDataSet.Магазин)
+        Me.МагазинDataGridView.DataSource = Me.МагазинBindingSource
 
     End Sub
 
