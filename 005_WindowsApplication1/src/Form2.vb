@@ -17,5 +17,14 @@ Public Class Form2
         End
     End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' The task is run again on new data: this run's results go, and Form1 is back in front.
+        ListBox1.Items.Clear()
+        TextBox3.Text = ""
+        TextBox4.Text = ""
+        Me.Hide()
+        Form1.Activate()
+    End Sub
+
 
 End Class
