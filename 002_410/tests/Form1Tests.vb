@@ -5,9 +5,9 @@ Public Class Form1Tests
     Private ReadOnly Kept As String() = {"просто строка. тут", "мир"}
 
     ' The form as the program shows it, in a new working folder holding in.txt.
-    Private Shared Function FormOver(ByVal text As String) As Лаб_4._10.Form1
+    Private Shared Function FormOver() As Лаб_4._10.Form1
         Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
-        IO.File.WriteAllText("in.txt", text)
+        IO.File.WriteAllText("in.txt", Source)
         Dim form As New Лаб_4._10.Form1()
         form.TextBox1.Text = "in"
         form.TextBox2.Text = "out"
@@ -16,13 +16,18 @@ Public Class Form1Tests
         Return form
     End Function
 
-    <Fact>
-    Public Sub StreamButtonListsFiltersWritesAndCounts()
-        Dim form = FormOver(Source)
-        form.Button1.PerformClick()
+    ' Both buttons list every line in ListBox1 and the kept ones in ListBox2 and out.txt.
+    Private Sub AssertFiltered(ByVal form As Лаб_4._10.Form1)
         Assert.Equal(All, form.ListBox1.Items.Cast(Of String)())
         Assert.Equal(Kept, form.ListBox2.Items.Cast(Of String)())
         Assert.Equal(Kept.Concat({""}), IO.File.ReadAllLines("out.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub StreamButtonListsFiltersWritesAndCounts()
+        Dim form = FormOver()
+        form.Button1.PerformClick()
+        AssertFiltered(form)
         ' Lines read back from out.txt (the last index, 2) less the words holding a dot (1).
         Assert.Equal("1", form.TextBox3.Text)
         Assert.Equal({"1"}, IO.File.ReadAllLines("cnt.txt"))
@@ -31,11 +36,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub DescriptorButtonFiltersInTheWorkingFolder()
-        Dim form = FormOver(Source)
+        Dim form = FormOver()
         form.Button3.PerformClick()
-        Assert.Equal(All, form.ListBox1.Items.Cast(Of String)())
-        Assert.Equal(Kept, form.ListBox2.Items.Cast(Of String)())
-        Assert.Equal(Kept.Concat({""}), IO.File.ReadAllLines("out.txt"))
+        AssertFiltered(form)
         form.Close()
     End Sub
 

@@ -69,19 +69,23 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub UpdateAllSavesNothingWhenOneRowFails()
+    Public Sub UpdateAllSavesNothingWhenOneRowFailsAndTheBackupGivesTheRowsBack()
         Dim form = Shown()
         Dim table = form.МагазинDataSet.Магазин
         table.Rows.Add(Nothing, #4/1/2012#, "Новиков", "Чай", 300)
         ' A row that another program has deleted meanwhile can't be updated.
-        Saved()
         Using connection As New SqliteConnection(Магазин.My.MySettings.Default.МагазинConnectionString)
             connection.Open()
             Call New SqliteCommand("DELETE FROM Магазин WHERE Код = 5", connection).ExecuteNonQuery()
         End Using
         table.Rows(4)("Цена") = 1000
+        form.TableAdapterManager.BackupDataSetBeforeUpdate = True
         Assert.Throws(Of DBConcurrencyException)(Sub() form.TableAdapterManager.UpdateAll(form.МагазинDataSet))
         Assert.Equal(4, Saved().Length)
+        ' The backup gives the rows back unsaved, the new one with its own number.
+        Assert.Equal(DataRowState.Added, table.Rows(5).RowState)
+        Assert.Equal(-1, table.Rows(5)("Код"))
+        Assert.Equal(DataRowState.Modified, table.Rows(4).RowState)
         form.Close()
     End Sub
 End Class
