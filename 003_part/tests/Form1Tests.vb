@@ -50,8 +50,9 @@ Public Class Form1Tests
         table.Rows(0)("Цена") = 1250
         form.Button2.PerformClick()
         Assert.Equal(6, table.Rows(5)("Код"))
-        Assert.Equal(String.Join("|", 1, #3/1/2012#, "Иванов", "Чайник", 1250), Saved()(0))
-        Assert.Equal(String.Join("|", 6, #4/1/2012#, "Новиков", "Чай", 300), Saved()(5))
+        Dim rows = Saved()
+        Assert.Equal(String.Join("|", 1, #3/1/2012#, "Иванов", "Чайник", 1250), rows(0))
+        Assert.Equal(String.Join("|", 6, #4/1/2012#, "Новиков", "Чай", 300), rows(5))
         form.Close()
     End Sub
 
