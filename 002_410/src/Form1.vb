@@ -87,6 +87,8 @@ Public Class Form1
             st.Close()   'Закрываем поток после успешного чтения
         Catch ex As Exception
             MsgBox("Невозможно прочитать данные из файла")
+            ' Nothing tells the caller that no result is to be written from a failed read.
+            P = Nothing
         End Try
     End Sub
 
@@ -140,6 +142,7 @@ Public Class Form1
         filename3 = TextBox4.Text & ".txt"
         'Считываем исходный текстовый файл
         read(filename1, string1, P)
+        If P Is Nothing Then Exit Sub
 
         'Записываем строки, удовлетворяющие заданию, в файл  результатов
         write(filename2, P)
@@ -181,6 +184,7 @@ Public Class Form1
             Loop
         Catch ex As Exception
             MsgBox("Невозможно прочитать данные из файла")
+            P = Nothing
         Finally
             FileClose(1)
         End Try
@@ -208,6 +212,7 @@ Public Class Form1
         filename2 = TextBox2.Text & ".txt"
         'Считываем исходный текстовый файл
         readdes(filename1, string1, P)
+        If P Is Nothing Then Exit Sub
         'Записываем строки, удовлетворяющие заданию, в файл  результатов
         writedes(filename2, P)
     End Sub
