@@ -26,13 +26,13 @@ Public Class Form1
         Dim min As Integer
         min = Integer.MaxValue
         ' n is the last row index, so both loops include it; an empty table gives -1 and t stays
-        ' unchanged.
+        ' unchanged. A row deleted and not yet saved has no fields to read, so it is skipped.
         For i = 0 To n Step 1
-            If (b.Item(i).Item(4) < min) Then min = b.Item(i).Item(4)
+            If b.Item(i).RowState <> DataRowState.Deleted AndAlso (b.Item(i).Item(4) < min) Then min = b.Item(i).Item(4)
         Next
         For i = 0 To n Step 1
             ' Every row equal to the minimum is appended, so ties all appear, one per line.
-            If b.Item(i).Item(4) = min Then t = t & b.Item(i).Item(1) & " , " & b.Item(i).Item(2) & " , " & b.Item(i).Item(3) & " , " & b.Item(i).Item(4) & vbCrLf
+            If b.Item(i).RowState <> DataRowState.Deleted AndAlso b.Item(i).Item(4) = min Then t = t & b.Item(i).Item(1) & " , " & b.Item(i).Item(2) & " , " & b.Item(i).Item(3) & " , " & b.Item(i).Item(4) & vbCrLf
 
         Next
 

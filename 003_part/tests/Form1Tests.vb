@@ -39,6 +39,10 @@ Public Class Form1Tests
         Dim form = Shown()
         form.Button1.PerformClick()
         Assert.Equal(CStr(#3/2/2012#) & " , Петров , Утюг , 900" & vbCrLf & CStr(#3/7/2012#) & " , Кузнецов , Фен , 900" & vbCrLf, form.TextBox1.Text)
+        ' A row deleted in the grid and not yet saved is left out.
+        form.МагазинDataSet.Магазин.Rows(1).Delete()
+        form.Button1.PerformClick()
+        Assert.Equal(CStr(#3/7/2012#) & " , Кузнецов , Фен , 900" & vbCrLf, form.TextBox1.Text)
         form.Close()
     End Sub
 
