@@ -2,11 +2,8 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim st As Single, a As String
-        ' A new run: Form2 still shows the last one, deletevir and deleteub have shrunk vir1 and
-        ' ub1 to its loss-making cinemas, and read2 has counted them into p.
+        ' A new run: Form2 still shows the last one.
         Form2.Close()
-        ReDim vir1(9), ub1(9)
-        p = 0
         SrStoim(st)
         vvodMatrMest(m)
         a = ""

@@ -105,6 +105,8 @@ Module Module1
   Sub deletevir(ByVal vir() As Single, ByRef vir1() As Single)
     Dim i, k As Integer
     k = -1
+    ' A former run has shrunk vir1 to its own count, so it gets room for all ten again.
+    ReDim vir1(9)
     For i = 0 To 9
       ' Same test as deleteub and read2, so vir1, ub1 and the listed names stay in the same order.
       If ub(i) > vir(i) Then
@@ -118,6 +120,7 @@ Module Module1
   Sub deleteub(ByVal ub() As Single, ByRef ub1() As Single)
     Dim i, k As Integer
     k = -1
+    ReDim ub1(9)
     For i = 0 To 9
       If ub(i) > vir(i) Then
         k = k + 1
@@ -140,6 +143,9 @@ Module Module1
     Dim sr As StreamReader
     Dim str As String
     sr = New StreamReader("kino.txt")
+    ' Each run lists and counts its cinemas anew, in place of the former run's.
+    Form2.ListBox1.Items.Clear()
+    p = 0
     Do While Not sr.EndOfStream
       ' Incremented before use, so the starting value must be one below the first cinema index.
       i = i + 1

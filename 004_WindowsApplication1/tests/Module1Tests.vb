@@ -44,6 +44,17 @@ Public Class Module1Tests
         Assert.Equal("2500   " & vbCrLf & vbCrLf, form.TextBox3.Text)
         Assert.Equal("5000   " & vbCrLf & vbCrLf, form.TextBox4.Text)
         Assert.Equal("18500", form.TextBox5.Text)
+        ' Solving again, and then with a second cinema at a loss, shows only the new results.
+        form.Button1.PerformClick()
+        Assert.Equal({"Космос", ""}, form.ListBox1.Items.Cast(Of String)())
+        For j = 0 To 4
+            b(5, j) = 50
+        Next j
+        viruchka(b, 10, vir)
+        Ubitok(m, 10, vir, ub)
+        form.Button1.PerformClick()
+        Assert.Equal({"Космос", "", "Мир", ""}, form.ListBox1.Items.Cast(Of String)())
+        Assert.Equal("5000   " & vbCrLf & vbCrLf & "5000   " & vbCrLf & vbCrLf, form.TextBox4.Text)
         form.Close()
     End Sub
 End Class
