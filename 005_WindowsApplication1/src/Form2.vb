@@ -1,16 +1,39 @@
 Public Class Form2
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim z As String = ""
+        Dim i, k As Integer, nom(9) As Integer, klu(9), sum As Single
         read2()
+        ' The cinemas whose loss exceeds their takings, the largest loss first: Sort puts the
+        ' negated losses in rising order. The total loss is that of all ten.
+        k = -1
+        For i = 0 To 9
+            sum = sum + ub(i)
+            If ub(i) > vir(i) Then
+                k = k + 1
+                nom(k) = i
+                klu(k) = -ub(i)
+            End If
+        Next i
+        ReDim Preserve nom(k), klu(k)
+        Array.Sort(klu, nom)
+        Dim v(k), u(k) As Single
+        ListBox1.Items.Clear()
+        For i = 0 To k
+            ListBox1.Items.Add(naz(nom(i)))
+            ListBox1.Items.Add("")
+            v(i) = vir(nom(i))
+            u(i) = ub(nom(i))
+        Next i
 
         ' vivodVirOrUb appends to its string, so z is cleared before each column.
         z = ""
-        vivodVirOrUb(vir, z)
+        vivodVirOrUb(v, z)
         TextBox3.Text = z
 
         z = ""
-        vivodVirOrUb(ub, z)
+        vivodVirOrUb(u, z)
         TextBox4.Text = z
+        TextBox5.Text = sum
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -22,6 +45,7 @@ Public Class Form2
         ListBox1.Items.Clear()
         TextBox3.Text = ""
         TextBox4.Text = ""
+        TextBox5.Text = ""
         Me.Hide()
         Form1.Activate()
     End Sub

@@ -19,8 +19,12 @@ Module Module1
     End Sub
     '! Процедура, которая вводит среднюю стоимость билета.
     Sub SrStoim(ByRef st As Single)
-        ' Empty or non-numeric input fails the implicit conversion to Single and throws.
-        st = InputBox("Введите среднюю стоимость билета")
+        ' Empty or non-numeric input fails the conversion to Single, and st then keeps its value.
+        Try
+            st = InputBox("Введите среднюю стоимость билета")
+        Catch ex As Exception
+            MsgBox("Не введена средняя стоимость")
+        End Try
     End Sub
     '!Процедура, которая вводит количество мест в кинотеатрах.
     Sub vvodMatrMest(ByRef m(,) As Single)
@@ -97,8 +101,8 @@ Module Module1
     '!Процедура, которая вывод массив выручки или убытка.
     Sub vivodVirOrUb(ByRef vir() As Single, ByRef a3 As String)
         Dim i As Integer
-        For i = 0 To 9
-            ' Appends to a3, so the caller clears it first, and it always writes indices 0 to 9.
+        For i = 0 To UBound(vir)
+            ' Appends to a3, so the caller clears it first.
             a3 = a3 & vir(i) & Space(3) & vbCrLf & vbCrLf
         Next i
     End Sub
@@ -122,12 +126,12 @@ Module Module1
     Sub read2()
         Dim i As Integer = 0
         Dim parse As FileIO.TextFieldParser
+        ' The names are kept in naz by cinema, and Form2 lists them in its own order.
+        ReDim naz(9)
         parse = New FileIO.TextFieldParser("kino.txt", System.Text.Encoding.Default)
         Do While Not parse.EndOfData
-            Form2.ListBox1.Items.Add(parse.ReadLine())
-
-            Form2.ListBox1.Items.Add("")
-
+            naz(i) = parse.ReadLine()
+            i = i + 1
         Loop
         parse.Close()
 
