@@ -1,21 +1,20 @@
 Public Class Form2
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim z As String = ""
-        Dim i, k As Integer, nom(9) As Integer, klu(9), sum As Single
+        Dim i, k As Integer, nom(9) As Integer, sum As Single
         read2()
-        ' The cinemas whose loss exceeds their takings, the largest loss first: Sort puts the
-        ' negated losses in rising order. The total loss is that of all ten.
+        ' The cinemas whose loss exceeds their takings, the largest loss first. The total loss is
+        ' that of all ten.
         k = -1
         For i = 0 To 9
             sum = sum + ub(i)
             If ub(i) > vir(i) Then
                 k = k + 1
                 nom(k) = i
-                klu(k) = -ub(i)
             End If
         Next i
-        ReDim Preserve nom(k), klu(k)
-        Array.Sort(klu, nom)
+        ReDim Preserve nom(k)
+        Array.Sort(nom, Function(x, y) ub(y).CompareTo(ub(x)))
         Dim v(k), u(k) As Single
         ListBox1.Items.Clear()
         For i = 0 To k
