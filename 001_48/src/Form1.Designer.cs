@@ -244,9 +244,9 @@ public class Form1 : Form
 	public void vvodMatr(ref float[,] L)
 	{
 		VBMath.Randomize();
-		for (int i = 0; i <= 7; i = checked(i + 1))
+		for (int i = 0; i <= 7; i++)
 		{
-			for (int j = 0; j <= 9; j = checked(j + 1))
+			for (int j = 0; j <= 9; j++)
 			{
 				L[i, j] = 10f * Conversions.ToSingle(Strings.Format(VBMath.Rnd(1f), "0.000"));
 			}
@@ -255,9 +255,9 @@ public class Form1 : Form
 
 	public void vivodMatr(float[,] L, ref string a)
 	{
-		for (int i = 0; i <= 7; i = checked(i + 1))
+		for (int i = 0; i <= 7; i++)
 		{
-			for (int j = 0; j <= 9; j = checked(j + 1))
+			for (int j = 0; j <= 9; j++)
 			{
 				a = a + Strings.Format(L[i, j], "00.00") + Strings.Space(3);
 			}
@@ -267,15 +267,15 @@ public class Form1 : Form
 
 	public void chetvert(float[,] L)
 	{
-		for (int i = 0; i <= 7; i = checked(i + 1))
+		for (int i = 0; i <= 7; i++)
 		{
-			for (int j = 0; j <= 9; j = checked(j + 1))
+			for (int j = 0; j <= 9; j++)
 			{
 				if (i < 4 & j < 5)
 				{
 					float t = L[i, j];
-					L[i, j] = L[checked(i + 4), checked(j + 5)];
-					L[checked(i + 4), checked(j + 5)] = t;
+					L[i, j] = L[i + 4, j + 5];
+					L[i + 4, j + 5] = t;
 				}
 			}
 		}
@@ -288,11 +288,11 @@ public class Form1 : Form
 
 	public void znachen(float[,] L, ref float min, ref float max)
 	{
-		min = 2.14748365E+09f;
-		max = -2.14748365E+09f;
-		for (int i = 0; i <= 7; i = checked(i + 1))
+		min = int.MaxValue;
+		max = -int.MaxValue;
+		for (int i = 0; i <= 7; i++)
 		{
-			for (int j = 0; j <= 9; j = checked(j + 1))
+			for (int j = 0; j <= 9; j++)
 			{
 				if (i >= 0 && i < 4 && j >= 0 && j < 5 && L[i, j] > max)
 				{
