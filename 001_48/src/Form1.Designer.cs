@@ -1,7 +1,6 @@
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using global::System;
-using global::System.Collections.Generic;
 using global::System.Diagnostics;
 using global::System.Drawing;
 using global::System.Runtime.CompilerServices;
@@ -12,8 +11,6 @@ namespace Лаб_4._8;
 public class Form1 : Form
 {
 	private global::System.ComponentModel.IContainer components;
-
-	private static List<WeakReference> __ENCList = new List<WeakReference>();
 
 	[AccessedThroughProperty("Label1")]
 	private Label _Label1;
@@ -139,15 +136,15 @@ public class Form1 : Form
 		[MethodImpl(MethodImplOptions.Synchronized)]
 		set
 		{
-			EventHandler value2 = Button1_Click;
+			EventHandler handler = Button1_Click;
 			if (_Button1 != null)
 			{
-				_Button1.Click -= value2;
+				_Button1.Click -= handler;
 			}
 			_Button1 = value;
 			if (_Button1 != null)
 			{
-				_Button1.Click += value2;
+				_Button1.Click += handler;
 			}
 		}
 	}
@@ -164,15 +161,15 @@ public class Form1 : Form
 		[MethodImpl(MethodImplOptions.Synchronized)]
 		set
 		{
-			EventHandler value2 = Button2_Click;
+			EventHandler handler = Button2_Click;
 			if (_Button2 != null)
 			{
-				_Button2.Click -= value2;
+				_Button2.Click -= handler;
 			}
 			_Button2 = value;
 			if (_Button2 != null)
 			{
-				_Button2.Click += value2;
+				_Button2.Click += handler;
 			}
 		}
 	}
@@ -309,10 +306,6 @@ public class Form1 : Form
 	[DebuggerNonUserCode]
 	public Form1()
 	{
-		lock (__ENCList)
-		{
-			__ENCList.Add(new WeakReference(this));
-		}
 		InitializeComponent();
 	}
 
@@ -460,21 +453,20 @@ public class Form1 : Form
 
 	private void Button1_Click(object sender, EventArgs e)
 	{
-		string a = default(string);
-		float[,] array = new float[8, 10];
-		vvodMatr(ref array);
-		a = "";
-		vivodMatr(array, ref a);
+		float[,] L = new float[8, 10];
+		vvodMatr(ref L);
+		string a = "";
+		vivodMatr(L, ref a);
 		TextBox1.Text = a;
-		float min = default(float);
-		float max = default(float);
-		znachen(array, ref min, ref max);
+		float min = 0f;
+		float max = 0f;
+		znachen(L, ref min, ref max);
 		vivod(max, TextBox3);
 		vivod(min, TextBox4);
-		chetvert(array);
-		string a2 = "";
-		vivodMatr(array, ref a2);
-		TextBox2.Text = a2;
+		chetvert(L);
+		a = "";
+		vivodMatr(L, ref a);
+		TextBox2.Text = a;
 	}
 
 	private void Button2_Click(object sender, EventArgs e)
