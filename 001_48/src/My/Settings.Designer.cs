@@ -45,9 +45,7 @@ namespace Лаб_4._8.My
 			{
 				if (!addedHandler)
 				{
-					object obj = addedHandlerLockObject;
-					ObjectFlowControl.CheckForSyncLockOnValueType(obj);
-					lock (obj)
+					lock (addedHandlerLockObject)
 					{
 						if (!addedHandler)
 						{

@@ -24,7 +24,7 @@ internal sealed class Resources
 		{
 			if (object.ReferenceEquals(resourceMan, null))
 			{
-				ResourceManager resourceManager = (resourceMan = new ResourceManager("Лаб_4._8.Resources", typeof(Resources).Assembly));
+				resourceMan = new ResourceManager("Лаб_4._8.Resources", typeof(Resources).Assembly);
 			}
 			return resourceMan;
 		}
