@@ -199,8 +199,8 @@ Public Class Form1
         End If
     End Sub
 
-    Public Sub vivod(ByVal file As String, ByVal LB As ListBox)
-        LB.Items.Add(file)
+    Public Sub vivod(ByVal line As String, ByVal LB As ListBox)
+        LB.Items.Add(line)
     End Sub
 
 
